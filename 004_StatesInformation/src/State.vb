@@ -259,13 +259,20 @@ Public Class State
     End Property
 
     Public Sub AddAreaCodes(ByVal areaCodes() As Integer)
-
+        For Each areaCode As Integer In areaCodes
+            AddAreaCode(areaCode)
+        Next
     End Sub
 
     Public Sub AddAreaCode(ByVal areaCode As Integer)
         'Must be between 100 and 999
         If areaCode > 99 And areaCode < 1000 Then
-
+            If m_areaCodes Is Nothing Then
+                ReDim m_areaCodes(0)
+            Else
+                ReDim Preserve m_areaCodes(m_areaCodes.Length)
+            End If
+            m_areaCodes(m_areaCodes.Length - 1) = areaCode
         End If
 
     End Sub
