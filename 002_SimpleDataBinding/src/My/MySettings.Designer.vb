@@ -40,3 +40,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.SimpleDataBinding.My.MySettings
+            Get
+                Return Global.SimpleDataBinding.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
