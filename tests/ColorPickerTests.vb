@@ -38,8 +38,7 @@ Public Class ColorPickerTests
             Dim answered = AnswerDialogs(Sub(dialog)
                                              form.FontDialog1.Font = chosen
                                              dialog.DialogResult = DialogResult.OK
-                                         End Sub)
-            form.buttonFont.PerformClick()
+                                         End Sub, Sub() form.buttonFont.PerformClick())
             Assert.Single(answered)
             Assert.Equal(chosen, form.tfColorBackground.Font)
         End Using

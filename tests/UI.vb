@@ -9,22 +9,24 @@ Module UI
         target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
     End Sub
 
-    ' Runs answer on the next modal window that opens (a dialog or a message box) and returns
-    ' the texts of the windows it answered.
-    Function AnswerDialogs(ByVal answer As Action(Of Form)) As List(Of String)
+    ' Runs action; each modal window (a dialog or a message box) that opens meanwhile is handed to
+    ' answer. Returns the titles of the windows answered.
+    Function AnswerDialogs(ByVal answer As Action(Of Form), ByVal action As Action) As List(Of String)
         Dim known As New List(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim answered As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If Not known.Contains(f) AndAlso f.Modal Then
-                                           known.Add(f)
-                                           answered.Add(f.Text)
-                                           answer(f)
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If Not known.Contains(f) AndAlso f.Modal Then
+                                               known.Add(f)
+                                               answered.Add(f.Text)
+                                               answer(f)
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
         Return answered
     End Function
 End Module

@@ -225,12 +225,8 @@ Public Class frmByteConverter
         ' A new window is created only when the slot is Nothing; otherwise the existing one is
         ' brought forward.
         If cApplicationForms.frmElement Is Nothing Then
-            With cApplicationForms
-
-                .frmElement = New frmElements
-                .frmElement.Show()
-
-            End With
+            cApplicationForms.frmElement = New frmElements
+            cApplicationForms.frmElement.Show()
 
 
         Else
@@ -252,12 +248,8 @@ Public Class frmByteConverter
         ' This follows the same open-or-reuse rule as the Elements item, keyed on its own shared
         ' slot.
         If cApplicationForms.frmFileAttribute Is Nothing Then
-            With cApplicationForms
-
-                .frmFileAttribute = New frmFileAttributes
-                .frmFileAttribute.Show()
-
-            End With
+            cApplicationForms.frmFileAttribute = New frmFileAttributes
+            cApplicationForms.frmFileAttribute.Show()
 
 
         Else
