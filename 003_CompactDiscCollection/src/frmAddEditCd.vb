@@ -151,6 +151,65 @@ Public Class frmAddEditCd
         End If
     End Sub
 
+    '==========================================================
+    '   Method Name: cmdSave_Click
+    '   Purpose: Saves the CD on the form to the xml data file and adds it to the list
+    '   Parameters:
+    '           sender - sent by caller
+    '           e - object type eventArgss
+    '   Returns: nothing
+    '==========================================================
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim albumYear As Integer
+        Dim lengthOfAlbum As Single
+        Dim blnValid As Boolean = True
+
+        'mark each field that can't be saved
+        errorProvider1.Clear()
+        If txtArtistName.Text = "" Then
+            errorProvider1.SetError(txtArtistName, "Enter the artist's name")
+            blnValid = False
+        End If
+        If txtAlbumName.Text = "" Then
+            errorProvider1.SetError(txtAlbumName, "Enter the album's name")
+            blnValid = False
+        End If
+        If Not Integer.TryParse(txtAlbumYear.Text, albumYear) Then
+            errorProvider1.SetError(txtAlbumYear, "Enter the year as a whole number")
+            blnValid = False
+        End If
+        If Not Single.TryParse(txtLengthOfDisc.Text, lengthOfAlbum) Then
+            errorProvider1.SetError(txtLengthOfDisc, "Enter the length in minutes")
+            blnValid = False
+        End If
+        If Not blnValid Then
+            Exit Sub
+        End If
+
+        'audioCd1 already holds the members and songs added
+        audioCd1.ArtistName = txtArtistName.Text
+        audioCd1.AlbumName = txtAlbumName.Text
+        audioCd1.AlbumYear = albumYear
+        audioCd1.LengthOfAlbum = lengthOfAlbum
+        audioCd1.Genre = cboGenre.SelectedIndex
+        audioCd1.Comment = txtComment.Text
+
+        If Not isCdUnique(FILE_NAME, audioCd1) Then
+            MessageBox.Show("This album is already in the CD list")
+            Exit Sub
+        End If
+
+        saveDataToDisc(audioCd1, FILE_NAME)
+        'the new CD is added to all three lists at the same index
+        Me.lbCdList.Items.Add(audioCd1.ArtistName + "  " + audioCd1.AlbumName)
+        artistList.Add(audioCd1.ArtistName)
+        albumList.Add(audioCd1.AlbumName)
+
+        'clear the form and start the next CD
+        btnClearAll_Click(sender, e)
+        audioCd1 = New AudioCD
+    End Sub
+
     Private Sub btnClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearAll.Click
         'clears all fields on form
         txtAlbumName.Text = ""
@@ -163,6 +222,8 @@ Public Class frmAddEditCd
         cboGenre.SelectedIndex = 0
         lbSongs.Items.Clear()
         lbBandMembers.Items.Clear()
+        audioCd1.Songs.Clear()
+        audioCd1.BandMembers.Clear()
 
     End Sub
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
@@ -291,11 +352,13 @@ Public Class frmAddEditCd
     Private Sub btnClearMembers1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMembers1.Click
         'clear band members from listbox
         lbBandMembers.Items.Clear()
+        audioCd1.BandMembers.Clear()
     End Sub
 
     Private Sub btnClearSongs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearSongs.Click
         'clear song list box
         Me.lbSongs.Items.Clear()
+        audioCd1.Songs.Clear()
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
