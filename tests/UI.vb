@@ -5,8 +5,8 @@ Imports System.Reflection
 ' Drives Windows Forms controls the way a user's input would.
 Module UI
     ' Calls a control's protected On... method, which raises the event its handlers listen to.
-    Sub Raise(ByVal target As Object, ByVal onMethod As String)
-        target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    Sub Raise(ByVal target As Object, ByVal onMethod As String, Optional ByVal e As EventArgs = Nothing)
+        target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
     ' Runs action; each modal window (a dialog or a message box) that opens meanwhile is handed to
