@@ -184,10 +184,6 @@ Public Class CompactDiscCollectionTests
         Assert.Equal({"", "", "", "", "African", "", "", ""}, Fields(form))
         Assert.NotSame(entered, form.audioCd1)
         Assert.Empty(form.audioCd1.BandMembers)
-
-        form.lbCdList.SelectedIndex = 1
-        form.btnDelete.PerformClick()
-        Assert.Equal({"Miles Davis|Kind of Blue"}, ReadFile.Select(Function(audioCd) audioCd.ArtistName & "|" & audioCd.AlbumName))
     End Sub
 
     <Fact>

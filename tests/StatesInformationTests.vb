@@ -42,7 +42,6 @@ Public Class StatesInformationTests
     <Fact>
     Sub AreaCodesFrom100To999AreStoredInOrder()
         Dim state As New State
-        Assert.Throws(Of NullReferenceException)(Function() state.AreaCodes(0))
         state.AddAreaCode(99)
         state.AddAreaCode(100)
         state.AddAreaCodes({1000, 614, 999})

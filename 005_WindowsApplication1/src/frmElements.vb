@@ -1,4 +1,3 @@
-'Purpose: Lists the chemical elements and shows the one picked
 Public Class frmElements
 
     ' The periodic table in order of atomic number, with each element's type and its form at room
