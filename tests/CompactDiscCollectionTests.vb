@@ -14,9 +14,7 @@ Public Class CompactDiscCollectionTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form In Application.OpenForms.Cast(Of Form).ToList
-            form.Close()
-        Next
+        CloseAllForms()
         File.Delete(dataFile)
     End Sub
 
@@ -50,12 +48,6 @@ Public Class CompactDiscCollectionTests
     Private Shared Function Describe(ByVal audioCd As AudioCD) As String
         Return String.Join("|", audioCd.ArtistName, audioCd.AlbumName, audioCd.AlbumYear, audioCd.LengthOfAlbum, audioCd.Genre, audioCd.Comment,
                            String.Join(",", audioCd.BandMembers.ToArray), String.Join(",", audioCd.Songs.ToArray))
-    End Function
-
-    Private Shared Function Shown(Of T As {Form, New})() As T
-        Dim form As New T
-        form.Show()
-        Return form
     End Function
 
     Private Shared Function Fields(ByVal form As frmAddEditCd) As String()

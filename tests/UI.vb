@@ -9,6 +9,20 @@ Module UI
         target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
+    ' Makes a window and shows it, as the program does.
+    Function Shown(Of T As {Form, New})() As T
+        Dim form As New T
+        form.Show()
+        Return form
+    End Function
+
+    ' Closes every open window, which frees the slots the windows keep for themselves.
+    Sub CloseAllForms()
+        For Each form In Application.OpenForms.Cast(Of Form).ToList
+            form.Close()
+        Next
+    End Sub
+
     ' Runs action; each modal window (a dialog or a message box) that opens meanwhile is handed to
     ' answer. Returns the titles of the windows answered.
     Function AnswerDialogs(ByVal answer As Action(Of Form), ByVal action As Action) As List(Of String)

@@ -4,18 +4,9 @@ Imports WindowsApplication1
 Public Class WindowsApplication1Tests
     Implements IDisposable
 
-    ' Closing the windows frees their slots in cApplicationForms for the next test.
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form In Application.OpenForms.Cast(Of Form).ToList
-            form.Close()
-        Next
+        CloseAllForms()
     End Sub
-
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Dim form As New T
-        form.Show()
-        Return form
-    End Function
 
     Private Shared Function AttributeBoxes(ByVal form As frmFileAttributes) As String()
         Return {form.txtFileName.Text, form.txtDirectoryName.Text, form.txtExtensionType.Text, form.txtPath.Text,
@@ -32,7 +23,7 @@ Public Class WindowsApplication1Tests
     Sub TypedPathShowsTheFileAndABadPathGetsTheMessage()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".txt")
         File.WriteAllText(path, "hello")
-        Dim form = Open(Of frmFileAttributes)()
+        Dim form = Shown(Of frmFileAttributes)()
         For Each bad In {"", "   ", path & ".missing"}
             form.txtFileChoosen.Text = bad
             Dim answered = AnswerDialogs(Sub(box) box.Close(), Sub() form.btOk.PerformClick())
@@ -49,7 +40,7 @@ Public Class WindowsApplication1Tests
     Sub BrowseShowsTheFileChosenInTheDialog()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".txt")
         File.WriteAllText(path, "hello")
-        Dim form = Open(Of frmFileAttributes)()
+        Dim form = Shown(Of frmFileAttributes)()
         ' As a user would: the path goes in the dialog's empty file name box, then Open is clicked.
         Dim answered = AnswerDialogs(Sub(dialog)
                                          dialog.Controls.OfType(Of ComboBox).First(Function(box) box.Text = "").Text = path
@@ -62,7 +53,7 @@ Public Class WindowsApplication1Tests
 
     <Fact>
     Sub ByteConverterFillsEveryUnitAndRefusesBadInput()
-        Dim form = Open(Of frmByteConverter)()
+        Dim form = Shown(Of frmByteConverter)()
         Dim boxes = {form.txtBytes, form.txtKilobytes, form.txtMegabytes, form.txtGigabytes, form.txtTerabytes,
                      form.txtPentabytes, form.txtExabytes, form.txtZettabytes, form.txtYottabytes}
         For Each bad In {({"abc", "Megabyte"}), ({"", "Megabyte"}), ({"5", Nothing})}
@@ -84,7 +75,7 @@ Public Class WindowsApplication1Tests
 
     <Fact>
     Sub ElementsListsThePeriodicTableAndShowsThePick()
-        Dim form = Open(Of frmElements)()
+        Dim form = Shown(Of frmElements)()
         Assert.Equal(118, form.lbElements.Items.Count)
         Assert.Equal({"Hydrogen", "Helium", "Lithium"}, form.lbElements.Items.Cast(Of String).Take(3))
         Assert.Equal("Oganesson", form.lbElements.Items(117))
@@ -99,7 +90,7 @@ Public Class WindowsApplication1Tests
 
     <Fact>
     Sub ViewMenusOpenOrBringForwardAndReopenAfterClose()
-        Dim files = Open(Of frmFileAttributes)()
+        Dim files = Shown(Of frmFileAttributes)()
         files.ElementsToolStripMenuItem.PerformClick()
         Dim elements = cApplicationForms.frmElement
         Assert.True(elements.Visible)
