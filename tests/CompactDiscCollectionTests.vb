@@ -203,11 +203,12 @@ Public Class CompactDiscCollectionTests
         Assert.Equal({"A  First", "C  Third"}, form.lbCdList.Items.Cast(Of String))
         Assert.Equal(0, form.lbCdList.SelectedIndex)
         Assert.Equal("First", form.txtAlbumName.Text)
-        form.lbCdList.SelectedIndex = 1
-        Assert.Equal("Third", form.txtAlbumName.Text)
         form.btnDelete.PerformClick()
         Assert.Equal({"1", "0"}, Ids())
-        Assert.Equal({"A  First"}, form.lbCdList.Items.Cast(Of String))
+        Assert.Equal({"C  Third"}, form.lbCdList.Items.Cast(Of String))
+        Assert.Equal(-1, form.lbCdList.SelectedIndex)
+        Assert.Equal("", form.txtAlbumName.Text)
+        Assert.False(form.btnDelete.Enabled)
     End Sub
 
     <Fact>

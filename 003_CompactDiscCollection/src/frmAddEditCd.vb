@@ -283,7 +283,7 @@ Public Class frmAddEditCd
         Dim fileStr As New FileStream(FILE_NAME, FileMode.Open, FileAccess.ReadWrite)
         Dim i As Integer
 
-        If (lbCdList.Items.Count > 0) Then
+        If (lbCdList.SelectedIndex >= 0) Then
 
             Try
 
@@ -334,7 +334,7 @@ Public Class frmAddEditCd
             Finally
                
                 ' Finally closes the stream whether or not retrieveCd throws. The Else branch
-                ' closes it when the list is empty.
+                ' closes it when no row is selected.
                 fileStr.Close()
                 If Not selectedCd Is Nothing Then
                     selectedCd = Nothing
