@@ -56,7 +56,8 @@ Public Class WindowsApplication1Tests
         Dim form = Shown(Of frmByteConverter)()
         Dim boxes = {form.txtBytes, form.txtKilobytes, form.txtMegabytes, form.txtGigabytes, form.txtTerabytes,
                      form.txtPentabytes, form.txtExabytes, form.txtZettabytes, form.txtYottabytes}
-        For Each bad In {({"abc", "Megabyte"}), ({"", "Megabyte"}), ({"5", Nothing})}
+        For Each bad In {({"abc", "Megabyte"}), ({"", "Megabyte"}), ({"5", Nothing}), ({"1E40", "Megabyte"}),
+                        ({"79228162514264337593543950335", "Kilobyte"})}
             form.txtNumberInput.Text = bad(0)
             form.cmbType.SelectedItem = bad(1)
             Dim answered = AnswerDialogs(Sub(box) box.Close(), Sub() form.btConvert.PerformClick())

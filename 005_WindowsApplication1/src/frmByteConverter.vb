@@ -38,10 +38,14 @@ Public Class frmByteConverter
 
         Else
 
-            ' A value beyond Decimal's range makes CDec throw here. The check above only tests
-            ' that the text is numeric.
-            Dim valueToConvert As Decimal = CDec(input)
-            convertNumber(valueToConvert, getComboText)
+            ' The check above only tests that the text is numeric: a value beyond Decimal's range
+            ' makes CDec, or the Kilobyte branch's product, overflow, and gets the same message.
+            Try
+                Dim valueToConvert As Decimal = CDec(input)
+                convertNumber(valueToConvert, getComboText)
+            Catch ex As OverflowException
+                MessageBox.Show("Enter a number or select a type to convert please.", "Invalid numeric value", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
 
         End If
 

@@ -35,7 +35,7 @@ Public Class frmFileAttributes
             .CheckFileExists = True
             'Ads the file extension and filter what types of files it shows
             .AddExtension = True
-            .Filter = "All Files|*.*|Bitmap Files (*)|*;*.gif;*.jpg"
+            .Filter = "All Files|*.*|Bitmap Files (*.bmp;*.gif;*.jpg)|*.bmp;*.gif;*.jpg"
             ' FilterIndex counts from 1, so 2 picks the "Bitmap Files" filter.
             .FilterIndex = 2
             'this check is for when a user presses Ok on the dialog box
@@ -51,11 +51,19 @@ Public Class frmFileAttributes
         Dim filePath As String = Me.txtFileChoosen.Text.Trim
         Dim fileInfo As System.IO.FileInfo = Nothing
         ' Only build the FileInfo for a non-empty trimmed path, since an empty path makes the
-        ' FileInfo constructor throw.
-        If filePath.Length <> 0 Then fileInfo = New System.IO.FileInfo(filePath)
-        ' AndAlso is needed here: when the box is empty, fileInfo stays Nothing, and And would
-        ' read Exists on it and throw.
-        If (filePath.Length <> 0) AndAlso fileInfo.Exists Then
+        ' FileInfo constructor throw; so does a path with a character or colon the system refuses,
+        ' and that path leaves fileInfo Nothing too.
+        If filePath.Length <> 0 Then
+            Try
+                fileInfo = New System.IO.FileInfo(filePath)
+            Catch ex As ArgumentException
+            Catch ex As NotSupportedException
+            Catch ex As System.IO.PathTooLongException
+            End Try
+        End If
+        ' AndAlso is needed here: when fileInfo stays Nothing, And would read Exists on it and
+        ' throw.
+        If fileInfo IsNot Nothing AndAlso fileInfo.Exists Then
             getFileAttributes(filePath)
         Else
             MessageBox.Show("The path you entered is incorrect or the file doesn't exist", "Not a valid file", MessageBoxButtons.OK, MessageBoxIcon.Error)
