@@ -153,7 +153,7 @@ Public Class CompactDiscCollectionTests
         Fill(form, "Nobody", "", "1968", "42.5")
         form.cmdSave.PerformClick()
         Assert.Equal({False, True, False, False}, Marks(form).Select(Function(mark) mark <> ""))
-        Fill(form, "Someone Else", "Kind of Blue", "2001", "50")
+        Fill(form, "Miles Davis", "Kind of Blue", "2001", "50")
         Dim answered = AnswerDialogs(Sub(box) box.Close(), Sub() form.cmdSave.PerformClick())
         Assert.Single(answered)
         Assert.Single(ReadFile)
@@ -248,6 +248,19 @@ Public Class CompactDiscCollectionTests
                      "AlbumYear: 1959" & nl & "Comment: on Kind of Blue" & nl & nl &
                      "Cd # 2" & nl & "Artist Name: The Band" & nl & "Album Name: Big Pink" & nl & "LengthOfAlbum: 40.5" & nl &
                      "Genre: 0" & nl & "AlbumYear: 1968" & nl & "Comment: on Big Pink" & nl & nl, output.ToString)
+
+        ' A file cut short: the message is answered and the CD read before the break is exported.
+        Dim text = File.ReadAllText(dataFile)
+        File.WriteAllText(dataFile, text.Substring(0, text.LastIndexOf("<AlbumName>")))
+        output = New StringWriter
+        Console.SetOut(output)
+        Try
+            Assert.Single(AnswerDialogs(Sub(box) box.Close(), Sub() list.ExportToWordToolStripMenuItem.PerformClick()))
+        Finally
+            Console.SetOut(original)
+        End Try
+        Assert.StartsWith("Cd # 1" & nl & "Artist Name: Miles Davis", output.ToString)
+        Assert.DoesNotContain("Cd # 2", output.ToString)
     End Sub
 
     <Fact>
@@ -293,15 +306,24 @@ Public Class CompactDiscCollectionTests
         Dim byArtist As New List(Of AudioCD) From {a, b, c}
         byArtist.Sort()
         Assert.Equal({b, c, a}, byArtist)
+
+        b.Songs = New ArrayList From {"1", "2"}
+        b.BandMembers = New ArrayList From {"Agnetha"}
+        Assert.Equal({"M", "A", "Z"}, sorted(New AudioCD.AudioCDSorter(AudioCD.AudioCDSorter.CompareBy.NumberOfSongs)))
+        Assert.Equal({"Agnetha"}, b.BandMembers.Cast(Of String))
     End Sub
 
     <Fact>
     Sub RetrieveTableHasARowPerCd()
-        WriteFile(Cd("Miles Davis", "Kind of Blue", 1959), Cd("The Band", "Big Pink", 1968), Cd("Abba", "Arrival", 1976))
+        WriteFile(Cd("Miles Davis", "Kind of Blue", 1959, {"Miles", "Coltrane"}, {"So What"}), Cd("The Band", "Big Pink", 1968), Cd("Abba", "Arrival", 1976))
         Dim table = retrieveTable(dataFile, New Microsoft.Office.Tools.Excel.Controls.DataGridView)
         Assert.Equal(8, table.Columns.Count)
         Assert.Equal({"Kind of Blue", "Big Pink", "Arrival"}, table.Rows.Cast(Of DataRow).Select(Function(row) CStr(row("Album Name"))))
         Assert.Equal({"1959", "1968", "1976"}, table.Rows.Cast(Of DataRow).Select(Function(row) CStr(row("Album Year"))))
+        Assert.Equal("Miles Davis", table.Rows(0)("Artist Name"))
+        Assert.Equal({"Miles", "Coltrane"}, CType(table.Rows(0)("BandMembers"), ArrayList).Cast(Of String))
+        Assert.Equal({"So What"}, CType(table.Rows(0)("Songs"), ArrayList).Cast(Of String))
+        Assert.Empty(CType(table.Rows(1)("BandMembers"), ArrayList))
     End Sub
 
     <Fact>
@@ -356,10 +378,11 @@ Public Class CompactDiscCollectionTests
     End Sub
 
     <Fact>
-    Sub UniqueAlbumsAreCheckedByExactAlbumName()
-        WriteFile(Cd("Miles Davis", "Kind of Blue", 1959))
+    Sub UniqueAlbumsAreCheckedByExactArtistAndAlbumName()
+        WriteFile(Cd("Miles Davis", "Kind of Blue", 1959), Cd("Anyone", "Else", 1))
         Using form As New frmAddEditCd
-            Assert.False(form.isCdUnique(dataFile, Cd("Anyone", "Kind of Blue", 1)))
+            Assert.False(form.isCdUnique(dataFile, Cd("Miles Davis", "Kind of Blue", 1)))
+            Assert.True(form.isCdUnique(dataFile, Cd("Anyone", "Kind of Blue", 1)))
             Assert.True(form.isCdUnique(dataFile, Cd("Miles Davis", "kind of blue", 1)))
             Assert.True(form.isCdUnique(dataFile, Cd("Miles Davis", "Sketches of Spain", 1)))
         End Using

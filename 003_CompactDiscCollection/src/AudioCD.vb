@@ -62,7 +62,7 @@
       Return m_bandMembers
     End Get
     Set(ByVal value As ArrayList)
-      m_bandMembers.Add(value)
+      m_bandMembers = value
     End Set
   End Property
 
@@ -80,7 +80,7 @@
       Return m_songs
     End Get
     Set(ByVal value As ArrayList)
-      m_songs.Add(value)
+      m_songs = value
     End Set
   End Property
 

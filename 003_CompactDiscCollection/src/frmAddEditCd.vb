@@ -242,6 +242,7 @@ Public Class frmAddEditCd
         'Open file to retrieve data
 
         myArrayList = retrieveAllCdsFromFile(fileStr)
+        fileStr.Close()
 
         'See if there is anything to load
         If (myArrayList Is Nothing) Then
@@ -259,7 +260,6 @@ Public Class frmAddEditCd
                 artistList.Add(CType(myArrayList.Item(k), AudioCD).ArtistName)
                 albumList.Add(CType(myArrayList.Item(k), AudioCD).AlbumName.ToString())
             Next
-            fileStr.Close()
         End If
 
 
@@ -402,6 +402,7 @@ Public Class frmAddEditCd
         'function checks if cd is already in the CD list
 
         Dim blnUniqueCd As Boolean
+        Dim artistName As String = ""
         Dim xrt As New XmlTextReader(File.Open(fileName, FileMode.Open, FileAccess.ReadWrite))
         ' With no resolver, external DTDs or entities named in the file are not fetched.
         xrt.XmlResolver = Nothing
@@ -426,12 +427,18 @@ Public Class frmAddEditCd
                 End If
                 element = xrt.Name
 
+                ' ArtistName comes before AlbumName in each Cd, so it is known when the album is.
+                If xrt.NodeType = XmlNodeType.Element And element = "ArtistName" Then
+                    xrt.Read()
+                    artistName = xrt.Value
+                End If
+
                 If element = "AlbumName" Then
                     xrt.Read()
-                    ' String.Equals is an ordinal, case-sensitive match on the album name alone.
-                    ' "Abbey Road" and "abbey road" count as different, and the artist is not
-                    ' compared.
-                    If xrt.Value.Equals(audioCdToCheck.AlbumName) Then
+                    ' String.Equals is an ordinal, case-sensitive match on the album and artist
+                    ' names. "Abbey Road" and "abbey road" count as different, and so do two
+                    ' artists' albums of the same name.
+                    If xrt.Value.Equals(audioCdToCheck.AlbumName) AndAlso artistName.Equals(audioCdToCheck.ArtistName) Then
                         'return false if duplicate is found
                         blnUniqueCd = False
                         ' Returning inside Try still runs Finally, so the reader is closed on this

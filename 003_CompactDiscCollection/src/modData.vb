@@ -214,8 +214,10 @@ Module modData
             Return retArrayList
         Catch ex1 As System.Xml.XmlException
             MessageBox.Show("Error " & ex1.Message)
+            Return retArrayList
         Catch ex2 As IOException
             MessageBox.Show("Error " & ex2.Message)
+            Return retArrayList
         Catch ex3 As Exception
             MessageBox.Show(ex3.ToString)
             Return retArrayList
@@ -405,7 +407,7 @@ Module modData
         Dim xmlDocToSave As XmlDocument = New XmlDocument
         xmlDocToSave.XmlResolver = Nothing
         cds = 0
-        xmlDocToSave.Load(FILE_NAME)
+        xmlDocToSave.Load(fileName)
         Dim audioCdListElement As XmlElement = xmlDocToSave.DocumentElement
         cds = Integer.Parse(audioCdListElement.GetAttribute("cds"))
 
@@ -452,7 +454,7 @@ Module modData
     ''' </summary>
     Public Function retrieveTable(ByVal fileName As String, ByRef dvgCdGrid As Microsoft.Office.Tools.Excel.Controls.DataGridView) As DataTable
         Dim dt As DataTable = New DataTable
-        Dim reader As New System.Xml.XmlTextReader(File.Open(modGlobal.FILE_NAME, FileMode.Open, FileAccess.Read))
+        Dim reader As New System.Xml.XmlTextReader(File.Open(fileName, FileMode.Open, FileAccess.Read))
         reader.XmlResolver = Nothing
         Dim audioCd As New AudioCD
         Dim bdInnerSongs As New BindingSource
@@ -467,9 +469,9 @@ Module modData
                     .Add("Artist Name")
                     .Add("Album Name")
                     .Add("Length Of Album")
-                    .Add("BandMembers")
+                    .Add("BandMembers", GetType(ArrayList))
                     .Add("Genre")
-                    .Add("Songs")
+                    .Add("Songs", GetType(ArrayList))
                     .Add("Album Year")
                     .Add("Comment")
 
@@ -509,11 +511,17 @@ Module modData
 
 
                                 reader.Read()
-                                audioCd.ArtistName = reader.Value
+                                audioCd.BandMembers.Add(reader.Value)
 
                                 reader.Read()
 
                             End If
+                        Case "Member"
+                            ' In the indented file whitespace follows <BandMembers> and <Songs>,
+                            ' so each Member and Track, the first too, is reached by its own case.
+                            reader.Read()
+                            audioCd.BandMembers.Add(reader.Value)
+                            reader.Read()
                         Case "Genre"
                             reader.Read()
                             audioCd.Genre = Convert.ToInt32(reader.Value)
@@ -524,11 +532,15 @@ Module modData
 
 
                                 reader.Read()
-                                audioCd.ArtistName = reader.Value
+                                audioCd.Songs.Add(reader.Value)
 
                                 reader.Read()
 
                             End If
+                        Case "Track"
+                            reader.Read()
+                            audioCd.Songs.Add(reader.Value)
+                            reader.Read()
                         Case "AlbumYear"
                             reader.Read()
                             audioCd.AlbumYear = Convert.ToInt32(reader.Value)
@@ -550,6 +562,8 @@ Module modData
                             drNewAudioCdListRow(7) = audioCd.Comment
 
                             dt.Rows.Add(drNewAudioCdListRow)
+                            ' Each row keeps its CD's lists, so the next CD starts with new ones.
+                            audioCd = New AudioCD
 
                         Case "AudioCdList"
                             reader.Read()
@@ -577,7 +591,7 @@ Module modData
     ''' </summary>
     Public Sub exportToWord(ByVal fileToRetrieve As String)
         Dim oApp As New Microsoft.Office.Interop.Word.Application
-        Dim oDoc As New Microsoft.Office.Interop.Word.Document
+        Dim oDoc As Microsoft.Office.Interop.Word.Document
         Dim audioCd As AudioCD
         ' Clone makes a shallow copy of the list. The opened stream is closed inside
         ' retrieveAllCdsFromFile.
