@@ -208,24 +208,24 @@ End Function
       Dim result As Integer
 
       ' cast the objects to their true type
-      Dim xIf As AudioCD = CType(x, AudioCD)
+      Dim xCd As AudioCD = CType(x, AudioCD)
       ' Anything that is not an AudioCD throws InvalidCastException here, and Nothing throws once
       ' a property is read.
-      Dim yIf As AudioCD = CType(y, AudioCD)
+      Dim yCd As AudioCD = CType(y, AudioCD)
 
       ' make the comparison they specified
       Select Case propertyToCompare
         Case CompareBy.AlbumName
           ' Two empty names compare as equal, and an empty name sorts before any non-empty one.
-          result = xIf.AlbumName.CompareTo(yIf.AlbumName)
+          result = xCd.AlbumName.CompareTo(yCd.AlbumName)
           Exit Select
 
         Case CompareBy.AlbumYear
           ' The default constructor leaves the year at 0, so albums with no year sort before all
           ' others.
-          If (xIf.AlbumYear > yIf.AlbumYear) Then
+          If (xCd.AlbumYear > yCd.AlbumYear) Then
             result = 1
-          ElseIf (xIf.AlbumYear < yIf.AlbumYear) Then
+          ElseIf (xCd.AlbumYear < yCd.AlbumYear) Then
             result = -1
           Else
             result = 0
@@ -233,19 +233,19 @@ End Function
           Exit Select
 
         Case CompareBy.Comment
-          result = xIf.Comment.CompareTo(yIf.Comment)
+          result = xCd.Comment.CompareTo(yCd.Comment)
           Exit Select
 
         Case CompareBy.Genre
           ' since enums are required to compare to one another, this will work
-          result = xIf.Genre.CompareTo(yIf.Genre)
+          result = xCd.Genre.CompareTo(yCd.Genre)
           Exit Select
 
         Case CompareBy.LengthOfAlbum
           ' A NaN length fails both tests, so it compares equal to every other length.
-          If (xIf.LengthOfAlbum > yIf.LengthOfAlbum) Then
+          If (xCd.LengthOfAlbum > yCd.LengthOfAlbum) Then
             result = 1
-          ElseIf (xIf.LengthOfAlbum < yIf.LengthOfAlbum) Then
+          ElseIf (xCd.LengthOfAlbum < yCd.LengthOfAlbum) Then
             result = -1
           Else
             result = 0
@@ -253,9 +253,9 @@ End Function
           Exit Select
 
         Case CompareBy.NumberOfSongs
-          If (xIf.NumberOfSongs > yIf.NumberOfSongs) Then
+          If (xCd.NumberOfSongs > yCd.NumberOfSongs) Then
             result = 1
-          ElseIf (xIf.NumberOfSongs < yIf.NumberOfSongs) Then
+          ElseIf (xCd.NumberOfSongs < yCd.NumberOfSongs) Then
             result = -1
           Else
             result = 0

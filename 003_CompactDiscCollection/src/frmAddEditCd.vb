@@ -56,8 +56,6 @@ Public Class frmAddEditCd
             setStartupForm(Me)
         End If
      
-        Dim startupCd As New AudioCD
-
         ' These controls stay disabled until a record is loaded or an item is added.
         Me.btnDelete.Enabled = False
         Me.btnClearMembers1.Enabled = False
@@ -112,7 +110,7 @@ Public Class frmAddEditCd
             If txtBandMembers.Text <> "" Then
 
                 'adds item to listbox
-                audioCd1.BandMembers.Add(CType(txtBandMembers.Text, String))
+                audioCd1.BandMembers.Add(txtBandMembers.Text)
                 ' The member is added to both audioCd1 and the list box, keeping the two in the
                 ' same order.
                 lbBandMembers.Items.Add(txtBandMembers.Text)
@@ -258,7 +256,7 @@ Public Class frmAddEditCd
                 ' The display text is the artist and album joined by two spaces.
                 Me.lbCdList.Items.Add(CType(myArrayList.Item(k), AudioCD).ArtistName + "  " + CType(myArrayList.Item(k), AudioCD).AlbumName)
                 artistList.Add(CType(myArrayList.Item(k), AudioCD).ArtistName)
-                albumList.Add(CType(myArrayList.Item(k), AudioCD).AlbumName.ToString())
+                albumList.Add(CType(myArrayList.Item(k), AudioCD).AlbumName)
             Next
         End If
 
@@ -299,7 +297,7 @@ Public Class frmAddEditCd
                 Me.txtAlbumYear.Text = CType(selectedCd.AlbumYear, Single)
                 Me.txtArtistName.Text = selectedCd.ArtistName
                 Me.txtComment.Text = selectedCd.Comment
-                Me.txtLengthOfDisc.Text = CType(selectedCd.LengthOfAlbum, Single)
+                Me.txtLengthOfDisc.Text = selectedCd.LengthOfAlbum
                 ' The combo items come from Enum.GetNames, which lists names in order of their
                 ' values. The genre's numeric value can serve as the index only while the enum
                 ' values run 0, 1, 2 without gaps.

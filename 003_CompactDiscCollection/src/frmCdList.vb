@@ -58,14 +58,12 @@ Public Class frmCdList
             Try
                 fsAlbum = New IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
 
-                ' The ArrayList clone is shallow, so its AudioCD objects are the ones the reader
-                ' returned.
-                Dim alCds As ArrayList = retrieveAllCdsFromFile(fsAlbum).Clone
+                Dim alCds As ArrayList = retrieveAllCdsFromFile(fsAlbum)
 
                 'Create and instance of the audiocd class then populates it with
                 ' each object (AudioCD) in my array
 
-                Dim albumCollection As New AudioCD
+                Dim audioCd As New AudioCD
 
                 Dim row As DataGridViewRow
                 'iterate through the collection adding the the data grid
@@ -76,31 +74,31 @@ Public Class frmCdList
                     ' cells.
                     row.CreateCells(dvgCdList)
 
-                    albumCollection = alCds(i)
+                    audioCd = alCds(i)
 
-                    row.Cells(0).Value = albumCollection.ArtistName
-                    row.Cells(1).Value = albumCollection.AlbumName
-                    row.Cells(2).Value = Convert.ToSingle(albumCollection.LengthOfAlbum)
+                    row.Cells(0).Value = audioCd.ArtistName
+                    row.Cells(1).Value = audioCd.AlbumName
+                    row.Cells(2).Value = audioCd.LengthOfAlbum
 
                     'Use that combobox to  populate the drop down to show band members
                     Dim tempbandMembers As DataGridViewComboBoxCell = row.Cells(3)
-                    For j As Integer = 0 To albumCollection.BandMembers.Count - 1
-                        tempbandMembers.Items.Add(albumCollection.BandMembers(j))
+                    For j As Integer = 0 To audioCd.BandMembers.Count - 1
+                        tempbandMembers.Items.Add(audioCd.BandMembers(j))
                     Next
                     tempbandMembers = Nothing
 
-                    row.Cells(4).Value = albumCollection.Genre
+                    row.Cells(4).Value = audioCd.Genre
 
                     'Use that combobox to populate the drop down to the list of songs
                     Dim tempSongs As DataGridViewComboBoxCell = row.Cells(5)
-                    For j As Integer = 0 To albumCollection.Songs.Count - 1
-                        tempSongs.Items.Add(albumCollection.Songs(j))
+                    For j As Integer = 0 To audioCd.Songs.Count - 1
+                        tempSongs.Items.Add(audioCd.Songs(j))
                     Next
                     tempSongs = Nothing
 
                     ' The year is stored as a Single, so 1999 becomes 1999.0 in the cell.
-                    row.Cells(6).Value = Convert.ToSingle(albumCollection.AlbumYear)
-                    row.Cells(7).Value = albumCollection.Comment
+                    row.Cells(6).Value = Convert.ToSingle(audioCd.AlbumYear)
+                    row.Cells(7).Value = audioCd.Comment
 
                     dvgCdList.Rows.Add(row)
 

@@ -36,9 +36,9 @@ Module modData
             item.AppendChild(audioCdListArtistName)
 
             ' Create <AlbumName> element, set value.
-            Dim aLbumName As XmlElement = xmlDocToSave.CreateElement("AlbumName")
-            aLbumName.InnerText = audioCdToSave.AlbumName.ToString
-            item.AppendChild(aLbumName)
+            Dim albumName As XmlElement = xmlDocToSave.CreateElement("AlbumName")
+            albumName.InnerText = audioCdToSave.AlbumName.ToString
+            item.AppendChild(albumName)
 
             ' Create <LengthOfAlbum> element, set value.
             Dim lengthOfAlbum As XmlElement = xmlDocToSave.CreateElement("LengthOfAlbum")
@@ -413,8 +413,8 @@ Module modData
 
         Dim index As Integer = 0
         Dim cdCount As Integer = cds
-        Dim cdObject As XmlNodeList = (xmlDocToSave.GetElementsByTagName("AudioCdList"))
-        Dim cdIndex As XmlNodeList = xmlDocToSave.GetElementsByTagName("Cd")
+        Dim audioCdListNodes As XmlNodeList = xmlDocToSave.GetElementsByTagName("AudioCdList")
+        Dim cdNodes As XmlNodeList = xmlDocToSave.GetElementsByTagName("Cd")
 
         xmlDocToSave.Load(fileName)
         Try
@@ -425,9 +425,9 @@ Module modData
             If Not (removableNode Is Nothing) Then
                 removableNode.ParentNode.RemoveChild(removableNode)
                 cdCount -= 1
-                DirectCast(cdObject(0), XmlElement).SetAttribute("cds", cdCount)
+                DirectCast(audioCdListNodes(0), XmlElement).SetAttribute("cds", cdCount)
                 For index = 0 To cdCount - 1
-                    DirectCast(cdIndex.Item(index), XmlElement).SetAttribute("id", index)
+                    DirectCast(cdNodes.Item(index), XmlElement).SetAttribute("id", index)
                 Next
                 xmlDocToSave.Save(fileName)
             End If
@@ -457,8 +457,6 @@ Module modData
         Dim reader As New System.Xml.XmlTextReader(File.Open(fileName, FileMode.Open, FileAccess.Read))
         reader.XmlResolver = Nothing
         Dim audioCd As New AudioCD
-        Dim bdInnerSongs As New BindingSource
-        Dim bdInnerBandMembers As New BindingSource
         Dim drNewAudioCdListRow As DataRow
 
         Try
@@ -593,9 +591,8 @@ Module modData
         Dim oApp As New Microsoft.Office.Interop.Word.Application
         Dim oDoc As Microsoft.Office.Interop.Word.Document
         Dim audioCd As AudioCD
-        ' Clone makes a shallow copy of the list. The opened stream is closed inside
-        ' retrieveAllCdsFromFile.
-        Dim arrAudioCdList As ArrayList = CType(retrieveAllCdsFromFile(File.Open(fileToRetrieve, FileMode.Open, FileAccess.Read)).Clone, ArrayList)
+        ' The opened stream is closed inside retrieveAllCdsFromFile.
+        Dim arrAudioCdList As ArrayList = retrieveAllCdsFromFile(File.Open(fileToRetrieve, FileMode.Open, FileAccess.Read))
         Dim cdCount As Integer = arrAudioCdList.Count
         Dim strBuildCd As New Text.StringBuilder
         Dim i As Integer
