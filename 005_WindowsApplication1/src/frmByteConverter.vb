@@ -9,7 +9,7 @@ Public Class frmByteConverter
 
     End Sub
 
-    Private Sub ConvertingSizeTypes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmByteConverter_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' This form registers itself on load, pairing with the clear in FormClosing.
         cApplicationForms.frmConvertBytes = Me
@@ -56,41 +56,41 @@ Public Class frmByteConverter
         ' SelectedIndex is known to be non-negative here because of the caller's check. A value of
         ' -1 would make CByte throw.
         Dim typeNumber As Byte = CByte(cmbType.SelectedIndex)
-        Dim placeHolder As String = ""
+        Dim sizeType As String = ""
         ' An index outside 0 to 8 leaves the result empty, and convertNumber then matches no
         ' branch and changes no box.
         Select Case typeNumber
 
             Case 0
-                placeHolder = "Byte"
+                sizeType = "Byte"
 
             Case 1
-                placeHolder = "Kilobyte"
+                sizeType = "Kilobyte"
 
             Case 2
-                placeHolder = "Megabyte"
+                sizeType = "Megabyte"
 
             Case 3
-                placeHolder = "Gigabyte"
+                sizeType = "Gigabyte"
 
             Case 4
-                placeHolder = "Terabyte"
+                sizeType = "Terabyte"
 
             Case 5
-                placeHolder = "Pentabyte"
+                sizeType = "Pentabyte"
 
             Case 6
-                placeHolder = "Exabyte"
+                sizeType = "Exabyte"
 
             Case 7
-                placeHolder = "Zettabyte"
+                sizeType = "Zettabyte"
 
             Case 8
-                placeHolder = "Yottabyte"
+                sizeType = "Yottabyte"
 
         End Select
 
-        Return placeHolder
+        Return sizeType
 
     End Function
 
@@ -109,7 +109,7 @@ Public Class frmByteConverter
             ' other boxes go through Double, where very small results such as 1 byte in yottabytes
             ' show in scientific notation.
             txtKilobytes.Text = CStr(valueToConvert / 1024)
-            txtMegabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Round(Math.Pow(1024, 2))))
+            txtMegabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 2)))
             txtGigabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 3)))
             txtTerabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 4)))
             txtPentabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 5)))
@@ -123,11 +123,11 @@ Public Class frmByteConverter
             ' Double.
             txtBytes.Text = CStr(valueToConvert * 1024)
             txtKilobytes.Text = txtNumberInput.Text
-            txtMegabytes.Text = CStr((Convert.ToDouble(valueToConvert) / (Math.Round(Math.Pow(1024, 1)))))
+            txtMegabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 1)))
             txtGigabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 2)))
             txtTerabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 3)))
             txtPentabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 4)))
-            txtExabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Round(Math.Pow(1024, 5), 2)))
+            txtExabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 5)))
             txtZettabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 6)))
             txtYottabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 7)))
 
@@ -135,7 +135,7 @@ Public Class frmByteConverter
 
             txtBytes.Text = CStr((Convert.ToDouble(valueToConvert) * Math.Pow(1024, 2)))
             txtKilobytes.Text = CStr((Convert.ToDouble(valueToConvert) * Math.Pow(1024, 1)))
-            txtMegabytes.Text = txtNumberInput.Text.ToString
+            txtMegabytes.Text = txtNumberInput.Text
             txtGigabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 1)))
             txtTerabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 2)))
             txtPentabytes.Text = CStr((Convert.ToDouble(valueToConvert) / Math.Pow(1024, 3)))
