@@ -50,9 +50,9 @@ Public Class frmColorPicker
 
     End Sub
 
-    Public Sub colorControl(ByVal control As Control, ByVal colorControl As Color)
+    Public Sub colorControl(ByVal control As Control, ByVal newColor As Color)
 
-        control.BackColor = colorControl
+        control.BackColor = newColor
 
     End Sub
 End Class
